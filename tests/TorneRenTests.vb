@@ -11,4 +11,19 @@ Public Class TorneRenTests
         Assert.Equal({f.InBox9, f.InBox10, f.InBox11, f.InBox12, f.InBox13, f.InBox14, f.InBox15, f.InBox16}, myInBox2)
         Assert.Equal({f.txtch1, f.txtch2}, myChannel)
     End Sub
+
+    <Fact>
+    Sub RunShowsTestFormAndReturnsOnceItIsClosed()
+        Dim app = TorneRen.My.MyProject.Application
+        Dim f = TorneRen.My.MyProject.Forms.TestForm
+        Dim shown = False
+        Assert.NotNull(Settings.Default)
+        AddHandler f.Shown, Sub(sender, e)
+                                shown = f.Visible
+                                f.Close()
+                            End Sub
+        app.Run({})
+        Assert.True(shown)
+        Assert.True(f.IsDisposed)
+    End Sub
 End Class
