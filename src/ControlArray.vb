@@ -9,7 +9,7 @@ Module ControlArray
     ''' Filled once, on first use of this module, from the default TestForm instance. Index i holds
     ''' control i+1.
     ''' </summary>
-    Public myCheckBoxen1() As CheckBox = {TestForm.Checkbox1, TestForm.CheckBox2, TestForm.CheckBox3, TestForm.CheckBox4, TestForm.CheckBox5, TestForm.CheckBox6, TestForm.CheckBox7, TestForm.CheckBox8}
+    Public myCheckBoxen1() As CheckBox = {TestForm.CheckBox1, TestForm.CheckBox2, TestForm.CheckBox3, TestForm.CheckBox4, TestForm.CheckBox5, TestForm.CheckBox6, TestForm.CheckBox7, TestForm.CheckBox8}
     ''' <summary>
     ''' Second group of eight: index 0 holds CheckBox9, likewise InBox9 below.
     ''' </summary>
